@@ -1,0 +1,1 @@
+-- Stand-in for the script loader's GUI library (libs/GUI.lua).

@@ -1,0 +1,1 @@
+-- Stand-in for the default radio station mod script (defaultradiostation.lua).

@@ -1,0 +1,1 @@
+-- Stand-in for the script loader's GUI example (addins/exampleGUI.lua).

@@ -1,0 +1,1 @@
+-- Stand-in for the godmode mod script (godmode.lua).

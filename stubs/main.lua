@@ -1,0 +1,1 @@
+-- Stand-in for the script loader's main script (main.lua).

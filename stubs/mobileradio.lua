@@ -1,0 +1,1 @@
+-- Stand-in for the mobile radio mod script (mobileradio.lua).

@@ -1,0 +1,1 @@
+-- Stand-in for the script loader's test module (addins/testmodule.lua).
