@@ -17,12 +17,11 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub StartOpensTheTrainerWindow()
-        Dim seen As Form1 = Nothing
         Dim texts As String() = Nothing
         Using closer As New Windows.Forms.Timer With {.Interval = 200, .Enabled = True}
             AddHandler closer.Tick, Sub()
                                         closer.Stop()
-                                        seen = Application.OpenForms.OfType(Of Form1)().Single()
+                                        Dim seen = Application.OpenForms.OfType(Of Form1)().Single()
                                         texts = {seen.Text, seen.TextBox2.Text, seen.TextBox3.Text}
                                         seen.Close()
                                     End Sub
