@@ -43,6 +43,7 @@ Public Class Form1
             Else
                 MsgBox("Wrong path !")
                 'wrong path 
+                Exit Sub
             End If
             'BEGIN INSTALL the files
 
@@ -59,17 +60,17 @@ Public Class Form1
                     ' Each resource is a byte array written whole, from offset 0 for its full
                     ' Length. FileMode.Create truncates an existing file, so reinstalling replaces
                     ' it.
-                    Dim AUDIO As New IO.FileStream(Me.TextBox1.Text + "\dsound.dll", IO.FileMode.Create)
-                    AUDIO.Write(My.Resources.dsound, 0, My.Resources.dsound.Length)
-                    AUDIO.Close()
+                    Using AUDIO As New IO.FileStream(Me.TextBox1.Text + "\dsound.dll", IO.FileMode.Create)
+                        AUDIO.Write(My.Resources.dsound, 0, My.Resources.dsound.Length)
+                    End Using
                     ' ScriptHookV.dll and NativeTrainer.asi go into the game root beside the
                     ' executable, next to dsound.dll.
-                    Dim scripthook As New IO.FileStream(Me.TextBox1.Text + "\ScriptHookV.dll", IO.FileMode.Create)
-                    scripthook.Write(My.Resources.ScriptHookV, 0, My.Resources.ScriptHookV.Length)
-                    scripthook.Close()
-                    Dim nativetrainer As New IO.FileStream(Me.TextBox1.Text + "\NativeTrainer.asi", IO.FileMode.Create)
-                    nativetrainer.Write(My.Resources.NativeTrainer, 0, My.Resources.NativeTrainer.Length)
-                    nativetrainer.Close()
+                    Using scripthook As New IO.FileStream(Me.TextBox1.Text + "\ScriptHookV.dll", IO.FileMode.Create)
+                        scripthook.Write(My.Resources.ScriptHookV, 0, My.Resources.ScriptHookV.Length)
+                    End Using
+                    Using nativetrainer As New IO.FileStream(Me.TextBox1.Text + "\NativeTrainer.asi", IO.FileMode.Create)
+                        nativetrainer.Write(My.Resources.NativeTrainer, 0, My.Resources.NativeTrainer.Length)
+                    End Using
                 End If
 
                 'Install godmode 
@@ -77,31 +78,31 @@ Public Class Form1
                     ' The lua mods go into scripts\addins, which exists only because asiloader
                     ' created it. If that failed, this FileStream throws and the generic error
                     ' below is shown.
-                    Dim godmode As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\godmode.lua", IO.FileMode.Create)
-                    godmode.Write(My.Resources.godmode, 0, My.Resources.godmode.Length)
-                    godmode.Close()
+                    Using godmode As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\godmode.lua", IO.FileMode.Create)
+                        godmode.Write(My.Resources.godmode, 0, My.Resources.godmode.Length)
+                    End Using
                 End If
                 'Install mobile Radio 
                 If Me.CheckBox4.Checked = True Then
-                    Dim mobileradio As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\mobileradio.lua", IO.FileMode.Create)
-                    mobileradio.Write(My.Resources.mobileradio, 0, My.Resources.mobileradio.Length)
-                    mobileradio.Close()
+                    Using mobileradio As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\mobileradio.lua", IO.FileMode.Create)
+                        mobileradio.Write(My.Resources.mobileradio, 0, My.Resources.mobileradio.Length)
+                    End Using
                 End If
 
                 'Install Default Radio Station
                 If Me.CheckBox5.Checked = True Then
-                    Dim defaultradiostation As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\defaultradiostation.lua", IO.FileMode.Create)
-                    defaultradiostation.Write(My.Resources.defaultradiostation, 0, My.Resources.defaultradiostation.Length)
-                    defaultradiostation.Close()
+                    Using defaultradiostation As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\defaultradiostation.lua", IO.FileMode.Create)
+                        defaultradiostation.Write(My.Resources.defaultradiostation, 0, My.Resources.defaultradiostation.Length)
+                    End Using
 
                 End If
 
                 'Install "Lamar Gunner"
 
                 If Me.CheckBox6.Checked = True Then
-                    Dim LamarGunner As New IO.FileStream(Me.TextBox1.Text + "\LamarGunner.asi", IO.FileMode.Create)
-                    LamarGunner.Write(My.Resources.LamarGunner, 0, My.Resources.LamarGunner.Length)
-                    LamarGunner.Close()
+                    Using LamarGunner As New IO.FileStream(Me.TextBox1.Text + "\LamarGunner.asi", IO.FileMode.Create)
+                        LamarGunner.Write(My.Resources.LamarGunner, 0, My.Resources.LamarGunner.Length)
+                    End Using
 
                 End If
 
@@ -139,24 +140,24 @@ Public Class Form1
             My.Computer.FileSystem.CreateDirectory(Me.TextBox1.Text + "\scripts")
             My.Computer.FileSystem.CreateDirectory(Me.TextBox1.Text + "\scripts\addins")
             My.Computer.FileSystem.CreateDirectory(Me.TextBox1.Text + "\scripts\libs")
-            Dim main As New IO.FileStream(Me.TextBox1.Text + "\scripts\main.lua", IO.FileMode.Create)
-            main.Write(My.Resources.main, 0, My.Resources.main.Length)
-            main.Close()
-            Dim GUI As New IO.FileStream(Me.TextBox1.Text + "\scripts\libs\GUI.lua", IO.FileMode.Create)
-            GUI.Write(My.Resources.GUI, 0, My.Resources.GUI.Length)
-            GUI.Close()
-            Dim basemodule As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\basemodule.lua", IO.FileMode.Create)
-            basemodule.Write(My.Resources.basemodule, 0, My.Resources.basemodule.Length)
-            basemodule.Close()
-            Dim testmodule As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\testmodule.lua", IO.FileMode.Create)
-            testmodule.Write(My.Resources.testmodule, 0, My.Resources.testmodule.Length)
-            testmodule.Close()
-            Dim exampleGUI As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\exampleGUI.lua", IO.FileMode.Create)
-            exampleGUI.Write(My.Resources.exampleGUI, 0, My.Resources.exampleGUI.Length)
-            exampleGUI.Close()
-            Dim LUA_SDK As New IO.FileStream(Me.TextBox1.Text + "\LUA_SDK.asi", IO.FileMode.Create)
-            LUA_SDK.Write(My.Resources.LUA_SDK, 0, My.Resources.LUA_SDK.Length)
-            LUA_SDK.Close()
+            Using main As New IO.FileStream(Me.TextBox1.Text + "\scripts\main.lua", IO.FileMode.Create)
+                main.Write(My.Resources.main, 0, My.Resources.main.Length)
+            End Using
+            Using GUI As New IO.FileStream(Me.TextBox1.Text + "\scripts\libs\GUI.lua", IO.FileMode.Create)
+                GUI.Write(My.Resources.GUI, 0, My.Resources.GUI.Length)
+            End Using
+            Using basemodule As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\basemodule.lua", IO.FileMode.Create)
+                basemodule.Write(My.Resources.basemodule, 0, My.Resources.basemodule.Length)
+            End Using
+            Using testmodule As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\testmodule.lua", IO.FileMode.Create)
+                testmodule.Write(My.Resources.testmodule, 0, My.Resources.testmodule.Length)
+            End Using
+            Using exampleGUI As New IO.FileStream(Me.TextBox1.Text + "\scripts\addins\exampleGUI.lua", IO.FileMode.Create)
+                exampleGUI.Write(My.Resources.exampleGUI, 0, My.Resources.exampleGUI.Length)
+            End Using
+            Using LUA_SDK As New IO.FileStream(Me.TextBox1.Text + "\LUA_SDK.asi", IO.FileMode.Create)
+                LUA_SDK.Write(My.Resources.LUA_SDK, 0, My.Resources.LUA_SDK.Length)
+            End Using
         Catch ex As Exception
 
             ' The error is only reported, not rethrown, so Button2_Click carries on with the mod
@@ -181,6 +182,7 @@ Public Class Form1
         If Me.TextBox2.Text = Me.TextBox3.Text Then
             Me.TextBox3.ForeColor = Color.Green
             Me.TextBox3.BackColor = Color.White
+            Me.Button2.Enabled = True
         Else
             Me.TextBox3.ForeColor = Color.Red
             Me.TextBox3.BackColor = Color.White
@@ -189,7 +191,7 @@ Public Class Form1
             Dim result As DialogResult = MessageBox.Show("You have the wrong game version: " + Me.TextBox3.Text + vbCrLf + " You need the version: 1.0.335.2" + vbCrLf + "Do you want to downgrade ??", "Wrong VERSION !!!", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
             ' A Yes/No box returns only Yes or No, and both answers disable Install. The matching
-            ' branch above leaves Button2's enabled state unchanged.
+            ' branch above enables it again.
             Select Case result
                 Case DialogResult.Yes
                     Process.Start("http://modhelp.example/gta-v-trainer/downgrade/")

@@ -55,7 +55,7 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub AWrongVersionAnsweredNoDisablesInstall()
+    Public Sub AWrongVersionAnsweredNoDisablesInstallUntilTheRightGameIsChosen()
         Using form = Opened()
             form.FolderBrowserDialog1.SelectedPath = Game.Folder(Game.WrongVersion)
             Dim seen = Click(form.Button1, "OK", "No", "OK")
@@ -63,6 +63,9 @@ Public Class Form1Tests
             Assert.Equal("You can´t install mods !!!!", seen(2))
             Assert.Equal(Drawing.Color.Red, form.TextBox3.ForeColor)
             Assert.False(form.Button2.Enabled)
+            form.FolderBrowserDialog1.SelectedPath = Game.Folder(Game.RightVersion)
+            Click(form.Button1, "OK")
+            Assert.True(form.Button2.Enabled)
         End Using
     End Sub
 
@@ -78,12 +81,16 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub InstallWithoutAGamePathAsksForIt()
+    Public Sub InstallWithoutAGameFolderWritesNothing()
+        Dim path = Game.Folder()
         Using form = Opened()
             form.CheckBox3.Checked = True
             Assert.Equal({"Please select the game path !"}, Click(form.Button2, "OK"))
+            form.TextBox1.Text = path
+            Assert.Equal({"Wrong path !"}, Click(form.Button2, "OK", "No"))
             Assert.False(form.PictureBox2.Visible)
         End Using
+        Assert.Empty(Directory.GetFileSystemEntries(path))
     End Sub
 
     <Fact>
@@ -124,12 +131,12 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AFailedLoaderWriteIsReportedAndTheModsAreStillTried()
-        Dim path = IO.Path.Combine(Game.Folder(), "GTA5")
-        File.WriteAllText(path, "")
+        Dim path = Game.Folder(Game.RightVersion)
+        File.WriteAllText(IO.Path.Combine(path, "scripts"), "")
         Using form = Opened(path)
             form.CheckBox3.Checked = True
-            Assert.Equal({"Wrong path !", "FAIL BY INSTALLING ASI LOADER, PLEASE INSTALLL MANUAL", "Error, please try again !"},
-                         Click(form.Button2, "OK", "OK", "OK"))
+            Assert.Equal({"FAIL BY INSTALLING ASI LOADER, PLEASE INSTALLL MANUAL", "Error, please try again !"},
+                         Click(form.Button2, "OK", "OK"))
             Assert.False(form.PictureBox2.Visible)
         End Using
     End Sub
